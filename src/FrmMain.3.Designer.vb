@@ -1,0 +1,61 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gbxGrundhonorar As System.Windows.Forms.GroupBox
+    Friend WithEvents lblGrundhonorar As System.Windows.Forms.Label
+    Friend WithEvents picGrundhonorar As System.Windows.Forms.PictureBox
+    Friend WithEvents txtGrundhonorar As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtEingangsangabe As System.Windows.Forms.TextBox
+    Friend WithEvents txtHonorarsatz As System.Windows.Forms.TextBox
+    Friend WithEvents cbxhonorarsatz As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxHonorarzone As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEingangswert As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents gbxHonorartafel As System.Windows.Forms.GroupBox
+    Friend WithEvents lblHonorartafel As System.Windows.Forms.Label
+    Friend WithEvents picHonorartafel As System.Windows.Forms.PictureBox
+    Friend WithEvents txtLeistungsbild As System.Windows.Forms.TextBox
+    Friend WithEvents cbxParargraph As System.Windows.Forms.ComboBox
+    Friend WithEvents lblzuschlag04 As System.Windows.Forms.Label
+    Friend WithEvents lblZuschlag03 As System.Windows.Forms.Label
+    Friend WithEvents lblZuschlag02 As System.Windows.Forms.Label
+    Friend WithEvents lblZuschlag01 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents lblDifferenz04 As System.Windows.Forms.Label
+    Friend WithEvents lblDifferenz03 As System.Windows.Forms.Label
+    Friend WithEvents lblDifferenz02 As System.Windows.Forms.Label
+    Friend WithEvents lblDifferenz01 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtBarometer As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents cmdReset As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNeu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOeffnen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSpeichern As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSpeichernUnter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDrucken As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuBeenden As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnsichtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KompaktToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErweitertToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BarometerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FixOnTopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HOAIAusgabeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_alte_ausgaben As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1996 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1991 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1988 As System.Windows.Forms.ToolStripMenuItem
+
+End Class

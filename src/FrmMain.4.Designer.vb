@@ -1,0 +1,54 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnu1985 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1977 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1971 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTafelfortschreibung As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLineareExtrapolation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRifT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHIV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptionen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWebUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FragezeichenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHilfe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRegistrieren As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuHOAI2021 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuInfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbNeu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbOeffnen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbSpeichern As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbDrucken As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbExportToWord As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbExportToExcel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbWebUpdate As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbBarometer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbInfo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents TopToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents RightToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
+    Friend WithEvents mnu2013 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu2002 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsbEnhance As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbReduce As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExportWord As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExportExcel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEnhance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReduce As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuLastFile_01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLastFile_02 As System.Windows.Forms.ToolStripMenuItem
+End Class
