@@ -24,4 +24,100 @@ Partial Class FrmMain
     ''' bcount writable bytes behind it; the declaration itself checks neither length.
     ''' </summary>
     Private Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" (ByRef dst As Byte, ByRef src As Integer, ByVal bcount As Integer)
+
+    Private Sub FrmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
+        MyRechnerForm.Starten()
+        BarometerZeigen(False)
+    End Sub
+
+    Private Sub CbxParargraph_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxParargraph.SelectedIndexChanged
+        If cbxParargraph.SelectedIndex < 0 OrElse MyHonorartafel Is Nothing Then Return
+        MyRechnerForm.TafelWaehlen(cbxParargraph.SelectedIndex)
+        MyRechnerForm.ReDraw(False)
+    End Sub
+
+    Private Sub Eingabe_Changed(sender As Object, e As EventArgs) Handles cbxHonorarzone.SelectedIndexChanged, cbxhonorarsatz.SelectedIndexChanged,
+            txtHonorarsatz.TextChanged, txtEingangsangabe.TextChanged, optLeistungsbildSub2.CheckedChanged, dgvLeistungsphasen.CellValueChanged,
+            chkUmbauten.CheckedChanged, txtUmbauSatz.TextChanged, chkWiederholungen.CheckedChanged, txtWiederholungSatz.TextChanged,
+            txtBesondereLeistungen.TextChanged, chkBesondereLeistungenNebenkostenwirksam.CheckedChanged, txtNebenkostensatz.TextChanged, txtMehrwertsteuersatz.TextChanged
+        MyRechnerForm.Einlesen()
+    End Sub
+
+    ''' <summary>
+    ''' Leaving a box the user typed in shows its value formatted.
+    ''' </summary>
+    Private Sub Eingabe_Leave(sender As Object, e As EventArgs) Handles txtHonorarsatz.LostFocus, txtEingangsangabe.LostFocus, txtUmbauSatz.LostFocus,
+            txtWiederholungSatz.LostFocus, txtBesondereLeistungen.LostFocus, txtNebenkostensatz.LostFocus, txtMehrwertsteuersatz.LostFocus
+        MyRechnerForm.ReDraw(False)
+    End Sub
+
+    ''' <summary>
+    ''' The plus/minus picture of a panel collapses or expands it; the sender's position in this
+    ''' list is the panel's Index.
+    ''' </summary>
+    Private Sub PicTeilform_Click(sender As Object, e As EventArgs) Handles picHonorartafel.Click, picGrundhonorar.Click, picLeistungsphasen.Click,
+            picErhoehungen.Click, picSonstiges.Click, picGesamthonorar.Click
+        Dim teil As RechnerTeilform = MyRechnerForm.Teilformen(Array.IndexOf({picHonorartafel, picGrundhonorar, picLeistungsphasen, picErhoehungen, picSonstiges, picGesamthonorar}, sender))
+        If teil.Eingeblendet Then
+            teil.Ausblenden(teil.Index)
+        Else
+            teil.Einblenden(teil.Index)
+        End If
+    End Sub
+
+    Private Sub KompaktToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KompaktToolStripMenuItem.Click
+        For Each teil As RechnerTeilform In MyRechnerForm.Teilformen
+            teil.Ausblenden(teil.Index, teil.Index = 5)
+        Next
+    End Sub
+
+    Private Sub ErweitertToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ErweitertToolStripMenuItem.Click
+        For Each teil As RechnerTeilform In MyRechnerForm.Teilformen
+            teil.Einblenden(teil.Index, teil.Index = 5)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' One decimal more or fewer for the v.H. values, between 0 and 2, kept in the settings.
+    ''' </summary>
+    Private Sub Enhance_Click(sender As Object, e As EventArgs) Handles mnuEnhance.Click, tsbEnhance.Click
+        NKvHSetzen(MyHonorarberechnung.NKvH + 1)
+    End Sub
+
+    Private Sub Reduce_Click(sender As Object, e As EventArgs) Handles mnuReduce.Click, tsbReduce.Click
+        NKvHSetzen(MyHonorarberechnung.NKvH - 1)
+    End Sub
+
+    Private Sub NKvHSetzen(ByVal Stellen As Integer)
+        MyHonorarberechnung.NKvH = CShort(Math.Min(Math.Max(Stellen, 0), 2))
+        My.Settings.NKvH = MyHonorarberechnung.NKvH
+        MyRechnerForm.ReDraw(False)
+    End Sub
+
+    Private Sub Barometer_Click(sender As Object, e As EventArgs) Handles BarometerToolStripMenuItem.Click, tsbBarometer.Click
+        BarometerZeigen(CType(sender, Object).Checked)
+    End Sub
+
+    ''' <summary>
+    ''' Shows or hides the barometer panel; the menu item and the toolbar button follow.
+    ''' </summary>
+    Private Sub BarometerZeigen(ByVal Zeigen As Boolean)
+        BarometerToolStripMenuItem.Checked = Zeigen
+        tsbBarometer.Checked = Zeigen
+        SplitContainer1.Panel2Collapsed = Not Zeigen
+        ClientSize = New Size(If(Zeigen, SplitContainer1.Width, SplitContainer1.SplitterDistance), ClientSize.Height)
+    End Sub
+
+    Private Sub CmdReset_Click(sender As Object, e As EventArgs) Handles cmdReset.Click
+        MyRechnerForm.BarometerBasis = MyHonorarberechnung.Nettohonorar
+        MyRechnerForm.ReDraw(False)
+    End Sub
+
+    Private Sub FixOnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FixOnTopToolStripMenuItem.Click
+        TopMost = FixOnTopToolStripMenuItem.Checked
+    End Sub
+
+    Private Sub MnuBeenden_Click(sender As Object, e As EventArgs) Handles mnuBeenden.Click
+        Close()
+    End Sub
 End Class
