@@ -1,3 +1,5 @@
+Imports HoaiLib
+
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class FrmMain
     Inherits System.Windows.Forms.Form
@@ -28,6 +30,14 @@ Partial Class FrmMain
     Private Sub FrmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
         MyRechnerForm.Starten()
         BarometerZeigen(False)
+    End Sub
+
+    ''' <summary>
+    ''' A new calculation in the current edition: first table, empty inputs, no file.
+    ''' </summary>
+    Private Sub MnuNeu_Click(sender As Object, e As EventArgs) Handles mnuNeu.Click, tsbNeu.Click
+        MyHonorarberechnung = New Honorarberechnung(MyHonorarberechnung.AusgabeGewaehlt)
+        MyRechnerForm.Starten()
     End Sub
 
     Private Sub CbxParargraph_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxParargraph.SelectedIndexChanged

@@ -8,14 +8,25 @@ Imports System.Threading
 ''' </summary>
 Public Module Programm
 
+    ''' <summary>The main window with a new calculation in the edition it is in.</summary>
     Public ReadOnly Property Hauptfenster As FrmMain
         Get
             Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
             Dim f As FrmMain = Global.HOAI50.My.MyProject.Forms.FrmMain
             If Not f.Visible Then f.Show()
+            f.mnuNeu.PerformClick()
             Application.DoEvents()
             Return f
         End Get
     End Property
+
+    ''' <summary>The first table with the given zone (0-based), rate (cbxhonorarsatz index) and input value.</summary>
+    Public Function Rechnen(ByVal Zone As Integer, ByVal Satz As Integer, ByVal Wert As String) As FrmMain
+        Dim f As FrmMain = Hauptfenster
+        f.cbxHonorarzone.SelectedIndex = Zone
+        f.cbxhonorarsatz.SelectedIndex = Satz
+        f.txtEingangsangabe.Text = Wert
+        Return f
+    End Function
 
 End Module
