@@ -4,6 +4,16 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Switches to edition code 9. 2021 uses the 2013 tables: coming from 2013 nothing moves,
+    ''' from any other edition the 2013 switch carries the table over.
+    ''' </summary>
+    Private Sub Mnu2021_Click(sender As Object, e As EventArgs) Handles mnu2021.Click
+        If (MyHonorarberechnung.AusgabeGewaehlt = 9) Then Return
+        If (MyHonorarberechnung.AusgabeGewaehlt <> 8) Then Mnu2013_Click(sender, e)
+        MyHonorarberechnung.AusgabeGewaehlt = 9
+        MyRechnerForm.ReDraw(False)
+    End Sub
+    ''' <summary>
     ''' Switches to edition code 8 and reloads its fee tables and rate list. The previously selected
     ''' table is then moved to its counterpart, chosen by the old edition code, the old 1-based
     ''' table index and the old sub flag.
@@ -155,7 +165,7 @@ Partial Public Class FrmMain
                         cbxParargraph.SelectedIndex = 1
                 End Select
             ' Code 8 never reaches this point, because the handler returns early for it. For code
-            ' 9 nothing is selected, so the list stays without a selection after the Clear above.
+            ' 9 nothing is selected here; the redraw keeps the table at its position in the same tables.
             Case 8, 9
         End Select
 
@@ -243,7 +253,7 @@ Partial Public Class FrmMain
                         cbxParargraph.SelectedIndex = 1
                 End Select
             ' Codes 4 to 6 take the first branch and 7 returns early. Any other code matches no
-            ' branch and leaves the list without a selection.
+            ' branch and the redraw keeps the table at its old position.
             Case 8, 9   '2009, 2013
                 Select Case old_Tafelindex
                     Case 1 ' § 31
@@ -333,7 +343,7 @@ Partial Public Class FrmMain
         'Initialisierung der Combobox
         Select Case old_HOAI_Ausgabe
             ' Switching among 1991, 1996 and 2002 reloads the same tables but sets no index. After
-            ' the Clear above, the list is therefore left without a selection.
+            ' the Clear above, the redraw selects the table at its old position again.
             Case 4, 5, 6    '1991, 1996 2002
             ' This map is not monotone. Old tables 7 and 8 go to the top positions 0 and 1, table
             ' 13 goes to 8, and table 6 goes to 9.
@@ -443,7 +453,7 @@ Partial Public Class FrmMain
         Dim old_HOAI_Ausgabe As Short = MyHonorarberechnung.AusgabeGewaehlt
         Dim old_Tafelindex As Short = CShort(MyHonorartafel.Tafelindex)
         ' Coming from 1991 or 2002, this check passes and the identical tables are loaded again.
-        ' The empty branch below then leaves nothing selected.
+        ' The empty branch below sets no index; the redraw keeps the table at its position.
         If (MyHonorarberechnung.AusgabeGewaehlt = 5) Then Return
         MyHonorarberechnung.Honorartafeln.Clear()
         'Laden der 1996-Tafeln  (identisch mit 2002)
@@ -710,8 +720,8 @@ Partial Public Class FrmMain
 
     End Sub
     ''' <summary>
-    ''' Each extrapolation command stores its own code: 1 here, 2 for RifT, 5 for HIV and 3 for AHO.
-    ''' No command in this class sets 4. Every command redraws, so the results follow the new choice
+    ''' Each extrapolation command stores its own code: 1 here, 2 for RifT, 5 for HIV, 3 for AHO and
+    ''' 4 for AHO homogene Bauwerke. Every command redraws, so the results follow the new choice
     ''' at once.
     ''' </summary>
     Private Sub MnuLineareExtrapolation_Click(sender As Object, e As EventArgs) Handles mnuLineareExtrapolation.Click
@@ -733,6 +743,18 @@ Partial Public Class FrmMain
             MyHonorartafel.FortschreibungGewaehlt = 3
             MyRechnerForm.ReDraw(False)
         End If
+    End Sub
+    ''' <summary>
+    ''' For tables with the AHO mark the AHO continuation distinguishes inhomogeneous (3) and
+    ''' homogeneous (4) buildings.
+    ''' </summary>
+    Private Sub MnuAHOi_Click(sender As Object, e As EventArgs) Handles MnuAHOi.Click
+        MyHonorartafel.FortschreibungGewaehlt = 3
+        MyRechnerForm.ReDraw(False)
+    End Sub
+    Private Sub MnuAHOh_Click(sender As Object, e As EventArgs) Handles MnuAHOh.Click
+        MyHonorartafel.FortschreibungGewaehlt = 4
+        MyRechnerForm.ReDraw(False)
     End Sub
 
 End Class

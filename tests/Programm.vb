@@ -30,3 +30,27 @@ Public Module Programm
     End Function
 
 End Module
+
+''' <summary>
+''' Closes the next message box while the test's action runs, and keeps its title.
+''' </summary>
+Public Class Meldung
+    Implements IDisposable
+
+    Public Text As String
+    Private WithEvents Uhr As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+
+    Private Sub Uhr_Tick(sender As Object, e As EventArgs) Handles Uhr.Tick
+        For Each form As Form In Application.OpenForms
+            If form.GetType().Name = "MessageBoxForm" Then
+                Text = form.Text
+                form.Close()
+                Return
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Uhr.Dispose()
+    End Sub
+End Class
