@@ -30,6 +30,7 @@ Partial Class FrmMain
     Private Sub FrmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
         MyRechnerForm.Starten()
         BarometerZeigen(False)
+        LetzteDateienZeigen()
     End Sub
 
     ''' <summary>
@@ -38,6 +39,8 @@ Partial Class FrmMain
     Private Sub MnuNeu_Click(sender As Object, e As EventArgs) Handles mnuNeu.Click, tsbNeu.Click
         MyHonorarberechnung = New Honorarberechnung(MyHonorarberechnung.AusgabeGewaehlt)
         MyRechnerForm.Starten()
+        Dateiname = ""
+        LetzteDateienZeigen()
     End Sub
 
     Private Sub CbxParargraph_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxParargraph.SelectedIndexChanged
@@ -54,10 +57,11 @@ Partial Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' Leaving a box the user typed in shows its value formatted.
+    ''' Leaving a box or cell the user typed in shows its value formatted.
     ''' </summary>
     Private Sub Eingabe_Leave(sender As Object, e As EventArgs) Handles txtHonorarsatz.LostFocus, txtEingangsangabe.LostFocus, txtUmbauSatz.LostFocus,
-            txtWiederholungSatz.LostFocus, txtBesondereLeistungen.LostFocus, txtNebenkostensatz.LostFocus, txtMehrwertsteuersatz.LostFocus
+            txtWiederholungSatz.LostFocus, txtBesondereLeistungen.LostFocus, txtNebenkostensatz.LostFocus, txtMehrwertsteuersatz.LostFocus,
+            dgvLeistungsphasen.CellEndEdit
         MyRechnerForm.ReDraw(False)
     End Sub
 

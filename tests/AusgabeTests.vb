@@ -32,9 +32,9 @@ Public Class AusgabeTests
         Assert.Equal("Verkehrsanlagen", f.txtLeistungsbild.Text)
         f.mnu2002.PerformClick()
         f.cbxParargraph.SelectedIndex = 2
-        Using meldung As New Meldung
+        Using meldung As New Dialogantwort("MessageBoxForm")
             f.mnu2013.PerformClick()
-            Assert.Contains("HOAI-Honorarrechner", meldung.Text)
+            Assert.Contains("HOAI-Honorarrechner", meldung.Titel)
         End Using
         Assert.Equal("§ 35", f.cbxParargraph.Text)
         f.mnu2021.PerformClick()

@@ -32,19 +32,28 @@ Public Module Programm
 End Module
 
 ''' <summary>
-''' Closes the next message box while the test's action runs, and keeps its title.
+''' Answers the next open form of the given type while the test's action runs: with Antwort, or
+''' by closing it; keeps its title.
 ''' </summary>
-Public Class Meldung
+Public Class Dialogantwort
     Implements IDisposable
 
-    Public Text As String
+    Public Titel As String
+    Private ReadOnly Typ As String
+    Private ReadOnly Antwort As Action(Of Form)
     Private WithEvents Uhr As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+
+    Public Sub New(ByVal kTyp As String, Optional ByVal kAntwort As Action(Of Form) = Nothing)
+        Typ = kTyp
+        Antwort = If(kAntwort, Sub(form) form.Close())
+    End Sub
 
     Private Sub Uhr_Tick(sender As Object, e As EventArgs) Handles Uhr.Tick
         For Each form As Form In Application.OpenForms
-            If form.GetType().Name = "MessageBoxForm" Then
-                Text = form.Text
-                form.Close()
+            If form.GetType().Name = Typ Then
+                Uhr.Enabled = False
+                Titel = form.Text
+                Antwort(form)
                 Return
             End If
         Next

@@ -87,6 +87,53 @@ Namespace Global.HoaiLib
             Return Double.Parse(Text, Globalization.CultureInfo.InvariantCulture)
         End Function
 
+        Private Const Kennung As String = "HOAI50 Honorarberechnung"
+
+        ''' <summary>
+        ''' Writes the inputs of the calculation, one value a line, numbers culture-independent:
+        ''' edition, table, variant, zone, rate, typed rate, input value, Umbau, Wiederholung,
+        ''' Besondere Leistungen, rates, extrapolation, NKvH, project, then the chosen v.H. of each phase.
+        ''' </summary>
+        Public Sub Speichern(ByVal Datei As String)
+            Dim t As Honorartafel = Tafel
+            Dim werte As New List(Of Object) From {Kennung, AusgabeGewaehlt, t.Tafelindex, t.LeistungsbildSub, t.HonorarzoneIndex, t.SatzIndex,
+                t.BenutzerSatz, t.Eingangswert, t.Umbau, t.Umbausatz, t.Wiederholung, t.Wiederholungssatz, BesondereLeistungen,
+                BesondereLeistungenNebenkostenwirksam, Nebenkostensatz, Mehrwertsteuersatz, t.FortschreibungGewaehlt, NKvH, Projektnummer, Projektbezeichnung}
+            werte.AddRange(t.Leistungsphasen.Select(Function(p) CObj(p.Bewertung)))
+            File.WriteAllLines(Datei, werte.Select(Function(w) If(TypeOf w Is Double, CDbl(w).ToString("R", Globalization.CultureInfo.InvariantCulture), Convert.ToString(w, Globalization.CultureInfo.InvariantCulture))))
+        End Sub
+
+        ''' <summary>The calculation a file of Speichern holds; throws when the file cannot be read as one.</summary>
+        Public Shared Function Oeffnen(ByVal Datei As String) As Honorarberechnung
+            Dim z() As String = File.ReadAllLines(Datei)
+            If z(0) <> Kennung Then Throw New InvalidDataException(Datei)
+            Dim r As New Honorarberechnung(Short.Parse(z(1)))
+            r.Tafel = r.Honorartafeln(Integer.Parse(z(2)) - 1)
+            With r.Tafel
+                .LeistungsbildSub = Boolean.Parse(z(3))
+                .HonorarzoneIndex = Integer.Parse(z(4))
+                .SatzIndex = Integer.Parse(z(5))
+                .BenutzerSatz = Zahl(z(6))
+                .Eingangswert = Zahl(z(7))
+                .Umbau = Boolean.Parse(z(8))
+                .Umbausatz = Zahl(z(9))
+                .Wiederholung = Boolean.Parse(z(10))
+                .Wiederholungssatz = Zahl(z(11))
+                .FortschreibungGewaehlt = Short.Parse(z(16))
+                For i As Integer = 0 To .Leistungsphasen.Count - 1
+                    .Leistungsphasen(i).Bewertung = Zahl(z(20 + i))
+                Next
+            End With
+            r.BesondereLeistungen = Zahl(z(12))
+            r.BesondereLeistungenNebenkostenwirksam = Boolean.Parse(z(13))
+            r.Nebenkostensatz = Zahl(z(14))
+            r.Mehrwertsteuersatz = Zahl(z(15))
+            r.NKvH = Short.Parse(z(17))
+            r.Projektnummer = z(18)
+            r.Projektbezeichnung = z(19)
+            Return r
+        End Function
+
         ''' <summary>The fee after reductions and increases plus the Besondere Leistungen.</summary>
         Public ReadOnly Property Zwischensumme As Double
             Get
