@@ -115,6 +115,65 @@ Public Class RechnerForm
         End Get
     End Property
 
+    ''' <summary>
+    ''' One line of the printed page and the exports: Schluessel names it for the Excel formulas,
+    ''' Text is the formatted value, Wert the amount and Satz a rate or v.H. beside it.
+    ''' </summary>
+    Public Class Ausgabezeile
+        Public Schluessel As String
+        Public Bezeichnung As String
+        Public Text As String
+        Public Wert As Object
+        Public Satz As Object
+    End Class
+
+    ''' <summary>
+    ''' The calculation as lines for the printed page and the exports; the project, the date and
+    ''' the calculation path (the two table rows used and the interpolated von and bis) as asked.
+    ''' </summary>
+    Public Function Ausgabezeilen(ByVal Projekt As Boolean, ByVal Datum As Boolean, ByVal Rechenweg As Boolean) As List(Of Ausgabezeile)
+        Dim zeilen As New List(Of Ausgabezeile)
+        Dim zeile = Sub(Schluessel As String, Bezeichnung As String, Text As String, Wert As Object, Satz As Object)
+                        zeilen.Add(New Ausgabezeile With {.Schluessel = Schluessel, .Bezeichnung = Bezeichnung, .Text = Text, .Wert = Wert, .Satz = Satz})
+                    End Sub
+        Dim tafel As Honorartafel = MyHonorartafel
+        Dim w As String = tafel.Waehrung
+        Dim betrag = Function(Wert As Double) Format(Wert, "#,##0.00") & w
+        zeile("Ausgabe", "HOAI-Ausgabe", "HOAI " & Ausgabe, Nothing, Nothing)
+        If Projekt Then zeile("Projekt", "Projekt", Trim(MyHonorarberechnung.Projektnummer & " " & MyHonorarberechnung.Projektbezeichnung), Nothing, Nothing)
+        If Datum Then zeile("Datum", "Datum", Today.ToShortDateString(), Nothing, Nothing)
+        zeile("Tafel", "Honorartafel", tafel.Paragraph & " " & tafel.Titel, Nothing, Nothing)
+        zeile("Leistungsbild", "Leistungsbild", tafel.Leistungsbild, Nothing, Nothing)
+        zeile("Zone", "Honorarzone", tafel.Honorarzone.Bezeichnung, Nothing, Nothing)
+        zeile("Satz", "Honorarsatz", FrmMain.cbxhonorarsatz.Text & " " & Format(tafel.Honorarsatz, "#,##0.00 %"), tafel.Honorarsatz, Nothing)
+        zeile("Wert", tafel.Aktuell.Bezeichnung, Format(tafel.Eingangswert, "#,##0.00") & tafel.Einheit, tafel.Eingangswert, Nothing)
+        If Rechenweg Then
+            Dim werte As List(Of Double) = tafel.Aktuell.Eingangswerte
+            Dim i As Integer = Math.Min(Math.Max(tafel.Zeile, 0), werte.Count - 2)
+            For Each k As Integer In {i, i + 1}
+                zeile("Tafelzeile", "Tafelzeile", Format(werte(k) * If(tafel.Aktuell.Einheit = "€", tafel.Faktor, 1), "#,##0.00") & tafel.Einheit & ": " &
+                      betrag(tafel.Honorarzone.Von(k) * tafel.Faktor) & " - " & betrag(tafel.Honorarzone.Bis(k) * tafel.Faktor), Nothing, Nothing)
+            Next
+            zeile("Von", "von (interpoliert)", betrag(tafel.Von), tafel.Von, Nothing)
+            zeile("Bis", "bis (interpoliert)", betrag(tafel.Bis), tafel.Bis, Nothing)
+        End If
+        Dim g As Double = tafel.Grundhonorar
+        zeile("Grundhonorar", "Grundhonorar", betrag(g), g, Nothing)
+        For Each p As Leistungsphase In tafel.Leistungsphasen
+            zeile("Phase" & p.Nummer, "Lph. " & p.Nummer & " " & p.Bezeichnung, Format(p.Bewertung, VhFormat()) & " v.H.  " & betrag(p.Honorar(g)), p.Honorar(g), p.Bewertung)
+        Next
+        zeile("Bewertet", "Bewertetes Grundhonorar (" & Format(tafel.LeistungsphasenGesamtbewertung, VhFormat()) & " v.H.)", betrag(tafel.GrundhonorarBewertet), tafel.GrundhonorarBewertet, Nothing)
+        zeile("Umbau", "Umbauzuschlag " & Format(If(tafel.Umbau, tafel.Umbausatz, 0), "#,##0.00 %"), betrag(tafel.UmbauHonorar), tafel.UmbauHonorar, If(tafel.Umbau, tafel.Umbausatz, 0))
+        zeile("Wiederholung", "Wiederholungen (Lph. 1-7) " & Format(If(tafel.Wiederholung, tafel.Wiederholungssatz, 0), "#,##0.00 %"), betrag(tafel.WiederholungHonorar), tafel.WiederholungHonorar, If(tafel.Wiederholung, tafel.Wiederholungssatz, 0))
+        zeile("BL", "Besondere Leistungen", betrag(MyHonorarberechnung.BesondereLeistungen), MyHonorarberechnung.BesondereLeistungen, Nothing)
+        zeile("Zwischensumme", "Zwischensumme", betrag(MyHonorarberechnung.Zwischensumme), MyHonorarberechnung.Zwischensumme, Nothing)
+        zeile("Nebenkosten", "Nebenkosten " & Format(MyHonorarberechnung.Nebenkostensatz, "#,##0.00 %") & " auf " & betrag(MyHonorarberechnung.NebenkostenBasis), betrag(MyHonorarberechnung.Nebenkosten), MyHonorarberechnung.Nebenkosten, MyHonorarberechnung.Nebenkostensatz)
+        zeile("Netto", "Nettohonorar", betrag(MyHonorarberechnung.Nettohonorar), MyHonorarberechnung.Nettohonorar, Nothing)
+        zeile("MwSt", "Mehrwertsteuer " & Format(MyHonorarberechnung.Mehrwertsteuersatz, "#,##0.00 %"), betrag(MyHonorarberechnung.Mehrwertsteuer), MyHonorarberechnung.Mehrwertsteuer, MyHonorarberechnung.Mehrwertsteuersatz)
+        zeile("Brutto", "Bruttohonorar", betrag(MyHonorarberechnung.Bruttohonorar), MyHonorarberechnung.Bruttohonorar, Nothing)
+        Return zeilen
+    End Function
+
     ''' <summary>The Nettohonorar with the input value raised by Zuschlag.</summary>
     Private Function NettohonorarBei(ByVal Zuschlag As Double) As Double
         Dim x As Double = MyHonorartafel.Eingangswert
