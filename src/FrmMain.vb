@@ -31,6 +31,7 @@ Partial Class FrmMain
         MyRechnerForm.Starten()
         BarometerZeigen(False)
         LetzteDateienZeigen()
+        ExtrasEinrichten()
     End Sub
 
     ''' <summary>

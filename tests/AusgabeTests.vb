@@ -34,7 +34,7 @@ Public Class AusgabeTests
         f.cbxParargraph.SelectedIndex = 2
         Using meldung As New Dialogantwort("MessageBoxForm")
             f.mnu2013.PerformClick()
-            Assert.Contains("HOAI-Honorarrechner", meldung.Titel)
+            Assert.StartsWith("Wertermittlungen sind in der HOAI 2013 nicht mehr enthalten", meldung.Meldung)
         End Using
         Assert.Equal("§ 35", f.cbxParargraph.Text)
         f.mnu2021.PerformClick()

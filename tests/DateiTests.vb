@@ -67,7 +67,7 @@ Public Class DateiTests
         Antworten(f, Temp("kaputt"))
         Using meldung As New Dialogantwort("MessageBoxForm")
             f.mnuOeffnen.PerformClick()
-            Assert.Equal("HOAI-Honorarrechner", meldung.Titel)
+            Assert.EndsWith("kann nicht gelesen werden.", meldung.Meldung)
         End Using
         Assert.Equal("57.798,50 €", f.txtGrundhonorar.Text)
         Assert.NotEqual(Temp("kaputt"), f.mnuLastFile_01.Text)

@@ -33,12 +33,13 @@ End Module
 
 ''' <summary>
 ''' Answers the next open form of the given type while the test's action runs: with Antwort, or
-''' by closing it; keeps its title.
+''' by closing it; keeps its title and, for a message box, its text.
 ''' </summary>
 Public Class Dialogantwort
     Implements IDisposable
 
     Public Titel As String
+    Public Meldung As String
     Private ReadOnly Typ As String
     Private ReadOnly Antwort As Action(Of Form)
     Private WithEvents Uhr As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
@@ -53,6 +54,7 @@ Public Class Dialogantwort
             If form.GetType().Name = Typ Then
                 Uhr.Enabled = False
                 Titel = form.Text
+                Meldung = CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(form))
                 Antwort(form)
                 Return
             End If

@@ -534,6 +534,18 @@ Namespace My
                 Me("HOAIUseProxyRegistration") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8000/")>  _
+        Public Property HOAIUpdateServer() As String
+            Get
+                Return CType(Me("HOAIUpdateServer"),String)
+            End Get
+            Set
+                Me("HOAIUpdateServer") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
