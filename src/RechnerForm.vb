@@ -229,10 +229,11 @@ Public Class RechnerForm
                 .optLeistungsbildSub2.Checked = tafel.LeistungsbildSub
 
                 .lblEingangswert.Text = tafel.Aktuell.Bezeichnung
-                .cbxHonorarzone.Items.Clear()
-                For Each zone As Honorarzone In tafel.Aktuell.Zonen
-                    .cbxHonorarzone.Items.Add(zone.Bezeichnung)
-                Next
+                Dim zonen() As String = tafel.Aktuell.Zonen.Select(Function(z) z.Bezeichnung).ToArray()
+                If Not zonen.SequenceEqual(.cbxHonorarzone.Items.Cast(Of String)()) Then
+                    .cbxHonorarzone.Items.Clear()
+                    .cbxHonorarzone.Items.AddRange(zonen)
+                End If
                 .cbxHonorarzone.SelectedIndex = tafel.Aktuell.Zonen.IndexOf(tafel.Honorarzone)
                 .cbxhonorarsatz.SelectedIndex = tafel.SatzIndex
                 .txtHonorarsatz.ReadOnly = tafel.SatzIndex <> 7
