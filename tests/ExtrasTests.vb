@@ -36,6 +36,16 @@ Public Class ExtrasTests
         Global.HOAI50.My.Settings.Save()
     End Sub
 
+    <Fact>
+    Public Sub EinstellungenUeberstehenSpeichernUndNeuLaden()
+        Global.HOAI50.My.Settings.NKvH = 2
+        Global.HOAI50.My.Settings.Save()
+        Global.HOAI50.My.Settings.Reload()
+        Assert.Equal("True", Global.HOAI50.My.Settings.ShowFrmHonorartafel)
+        Assert.Equal(2S, Global.HOAI50.My.Settings.NKvH)
+        Global.HOAI50.My.Settings.NKvH = 1
+    End Sub
+
     ''' <summary>
     ''' Serves a copy of the update server's stand-in with the given version by
     ''' python3 -m http.server on a free port of 127.0.0.1, and points the setting at it.
