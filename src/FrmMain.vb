@@ -117,10 +117,12 @@ Partial Class FrmMain
     ''' Shows or hides the barometer panel; the menu item and the toolbar button follow.
     ''' </summary>
     Private Sub BarometerZeigen(ByVal Zeigen As Boolean)
+        ' The width with the panel, as the designer lays it out: taken at the first call, from Load.
+        Static Breite As Integer = ClientSize.Width
         BarometerToolStripMenuItem.Checked = Zeigen
         tsbBarometer.Checked = Zeigen
         SplitContainer1.Panel2Collapsed = Not Zeigen
-        ClientSize = New Size(If(Zeigen, SplitContainer1.Width, SplitContainer1.SplitterDistance), ClientSize.Height)
+        ClientSize = New Size(If(Zeigen, Breite, SplitContainer1.SplitterDistance), ClientSize.Height)
     End Sub
 
     Private Sub CmdReset_Click(sender As Object, e As EventArgs) Handles cmdReset.Click

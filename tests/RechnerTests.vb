@@ -109,6 +109,7 @@ Public Class RechnerTests
         f.BarometerToolStripMenuItem.PerformClick()
         Assert.True(f.tsbBarometer.Checked)
         Assert.False(f.SplitContainer1.Panel2Collapsed)
+        Assert.Equal(634, f.ClientSize.Width)
         f.cmdReset.PerformClick()
         f.txtEingangsangabe.Text = "410.000"
         Assert.Equal("1.351,98 €", f.txtBarometer.Text)
@@ -116,6 +117,7 @@ Public Class RechnerTests
         f.tsbBarometer.PerformClick()
         Assert.False(f.BarometerToolStripMenuItem.Checked)
         Assert.True(f.SplitContainer1.Panel2Collapsed)
+        Assert.Equal(450, f.ClientSize.Width)
     End Sub
 
     <Fact>
