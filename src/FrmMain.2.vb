@@ -47,7 +47,7 @@ Partial Public Class FrmMain
         cbxhonorarsatz.Items.Clear()
         cbxhonorarsatz.Items.Add("Mindestsatz")
         cbxhonorarsatz.Items.Add("Viertelsatz")
-        cbxhonorarsatz.Items.Add("Dritttelsatz")
+        cbxhonorarsatz.Items.Add("Drittelsatz")
         cbxhonorarsatz.Items.Add("Mittelsatz")
         cbxhonorarsatz.Items.Add("Zweidrittelsatz")
         cbxhonorarsatz.Items.Add("Dreiviertelsatz")
@@ -196,7 +196,7 @@ Partial Public Class FrmMain
         cbxhonorarsatz.Items.Clear()
         cbxhonorarsatz.Items.Add("Mindestsatz")
         cbxhonorarsatz.Items.Add("Viertelsatz")
-        cbxhonorarsatz.Items.Add("Dritttelsatz")
+        cbxhonorarsatz.Items.Add("Drittelsatz")
         cbxhonorarsatz.Items.Add("Mittelsatz")
         cbxhonorarsatz.Items.Add("Zweidrittelsatz")
         cbxhonorarsatz.Items.Add("Dreiviertelsatz")
@@ -333,7 +333,7 @@ Partial Public Class FrmMain
         cbxhonorarsatz.Items.Clear()
         cbxhonorarsatz.Items.Add("Mindestsatz")
         cbxhonorarsatz.Items.Add("Viertelsatz")
-        cbxhonorarsatz.Items.Add("Dritttelsatz")
+        cbxhonorarsatz.Items.Add("Drittelsatz")
         cbxhonorarsatz.Items.Add("Mittelsatz")
         cbxhonorarsatz.Items.Add("Zweidrittelsatz")
         cbxhonorarsatz.Items.Add("Dreiviertelsatz")
@@ -470,7 +470,7 @@ Partial Public Class FrmMain
         cbxhonorarsatz.Items.Clear()
         cbxhonorarsatz.Items.Add("Mindestsatz")
         cbxhonorarsatz.Items.Add("Viertelsatz")
-        cbxhonorarsatz.Items.Add("Dritttelsatz")
+        cbxhonorarsatz.Items.Add("Drittelsatz")
         cbxhonorarsatz.Items.Add("Mittelsatz")
         cbxhonorarsatz.Items.Add("Zweidrittelsatz")
         cbxhonorarsatz.Items.Add("Dreiviertelsatz")
@@ -535,9 +535,9 @@ Partial Public Class FrmMain
                     Case 5
                         cbxParargraph.SelectedIndex = 7
                     Case 6 ' § 51 (3)-(5) '2013 § 34 Absatz 4-6
-                        ' Old table 6 shares position 6 with table 4. The second radio button
+                        ' Old table 6 shares position 5 with table 3. The second radio button
                         ' marks the sub variant.
-                        cbxParargraph.SelectedIndex = 6
+                        cbxParargraph.SelectedIndex = 5
                         optLeistungsbildSub2.Checked = True
                     Case 7
                         cbxParargraph.SelectedIndex = 9
@@ -602,7 +602,7 @@ Partial Public Class FrmMain
         cbxhonorarsatz.Items.Clear()
         cbxhonorarsatz.Items.Add("Mindestsatz")
         cbxhonorarsatz.Items.Add("Viertelsatz")
-        cbxhonorarsatz.Items.Add("Dritttelsatz")
+        cbxhonorarsatz.Items.Add("Drittelsatz")
         cbxhonorarsatz.Items.Add("Mittelsatz")
         cbxhonorarsatz.Items.Add("Zweidrittelsatz")
         cbxhonorarsatz.Items.Add("Dreiviertelsatz")
@@ -667,7 +667,7 @@ Partial Public Class FrmMain
                     Case 5
                         cbxParargraph.SelectedIndex = 7
                     Case 6 ' § 51 (3)-(5) '2013 § 34 Absatz 4-6
-                        cbxParargraph.SelectedIndex = 6
+                        cbxParargraph.SelectedIndex = 5
                         optLeistungsbildSub2.Checked = True
                     Case 7
                         cbxParargraph.SelectedIndex = 9

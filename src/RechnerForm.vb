@@ -195,9 +195,11 @@ Public Class RechnerForm
         If Not Bereit OrElse Zeichnet Then Return
         Zeichnet = True
         Try
-            ' A table of the edition loaded before: take the one at its position in the new list.
+            ' The same tables loaded again (2013 for 2021, 2002 for 1996 and 1991), with no table
+            ' chosen: the table goes on as it was, phases and Leistungsbild too, at its position.
             If Not MyHonorarberechnung.Honorartafeln.Contains(MyHonorartafel) Then
-                TafelWaehlen(Math.Min(MyHonorartafel.Tafelindex, MyHonorarberechnung.Honorartafeln.Count) - 1)
+                MyHonorarberechnung.Honorartafeln(MyHonorartafel.Tafelindex - 1) = MyHonorartafel
+                MyHonorarberechnung.Tafel = MyHonorartafel
             End If
             Dim tafel As Honorartafel = MyHonorartafel
             tafel.InDM = (MyHonorarberechnung.AusgabeGewaehlt = 4 Or MyHonorarberechnung.AusgabeGewaehlt = 5) And Not My.Settings.EuroStattDM

@@ -7,6 +7,7 @@ Public Class AusgabeTests
         Assert.Equal("§ 34", f.cbxParargraph.Text)
         Assert.Equal("47.057,50 €", f.txtGrundhonorar.Text)
         Assert.Equal("HOAI-Honorarrechner 5.0, HOAI 2009", f.Text)
+        Assert.Equal("Drittelsatz", f.cbxhonorarsatz.Items(2))
         Assert.True(f.mnu2009.Checked)
         Assert.False(f.mnu2021.Checked)
         f.mnu2021.PerformClick()
@@ -14,8 +15,12 @@ Public Class AusgabeTests
         Assert.Equal("Gebäude", f.txtLeistungsbild.Text)
         Assert.Equal("57.798,50 €", f.txtGrundhonorar.Text)
         Assert.Equal("HOAI-Honorarrechner 5.0, HOAI 2021", f.Text)
+        f.optLeistungsbildSub2.Checked = True
+        f.dgvLeistungsphasen.Rows(7).Cells(2).Value = "20"
         f.mnu2013.PerformClick()
         Assert.Equal("§ 35", f.cbxParargraph.Text)
+        Assert.Equal("Innenräume", f.txtLeistungsbild.Text)
+        Assert.Equal("20,0", f.dgvLeistungsphasen.Rows(7).Cells(2).Value)
         Assert.True(f.mnu2013.Checked)
         f.mnu1996.PerformClick()
         Assert.Equal("§ 16", f.cbxParargraph.Text)
@@ -30,6 +35,12 @@ Public Class AusgabeTests
         f.mnu2009.PerformClick()
         Assert.Equal("§ 43/47", f.cbxParargraph.Text)
         Assert.Equal("Verkehrsanlagen", f.txtLeistungsbild.Text)
+        For Each alt As ToolStripMenuItem In {f.mnu1996, f.mnu1991}
+            f.mnu2021.PerformClick()
+            f.cbxParargraph.SelectedIndex = 5
+            alt.PerformClick()
+            Assert.Equal("§ 56 Verkehrsanlagen", f.cbxParargraph.Text & " " & f.txtLeistungsbild.Text)
+        Next
         f.mnu2002.PerformClick()
         f.cbxParargraph.SelectedIndex = 2
         Using meldung As New Dialogantwort("MessageBoxForm")
