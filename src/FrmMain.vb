@@ -110,7 +110,7 @@ Partial Class FrmMain
     End Sub
 
     Private Sub Barometer_Click(sender As Object, e As EventArgs) Handles BarometerToolStripMenuItem.Click, tsbBarometer.Click
-        BarometerZeigen(CType(sender, Object).Checked)
+        BarometerZeigen(sender.Checked)
     End Sub
 
     ''' <summary>

@@ -67,8 +67,7 @@ ByVal lparam As UInteger) As UInteger
 
         ' Val always reads "." as the decimal point whatever the culture, and it stops at the
         ' first character it cannot parse.
-        Dim ReturnValue As Double = Val(MyString)
-        GetValFromString = ReturnValue
+        GetValFromString = Val(MyString)
 
 
     End Function
